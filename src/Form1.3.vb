@@ -9,6 +9,8 @@ Partial Public Class Form1
     ''' equal the row count before the add.
     ''' </summary>
     Public NFila As Integer
+    Public NCol As Integer
+    Public MaxEnvDiarios, MaxEnvSemanales, MaxEnvMensuales, MaxEnvAnuales As Integer
     Public NRechazadosHoyPorElMismoTelefono As Integer
 
     Friend WithEvents DataGridView1 As System.Windows.Forms.DataGridView
@@ -162,7 +164,7 @@ Partial Public Class Form1
         If Trim(ClaveABuscar) = "" Then
             ClaveABuscar = "Error:Clave sin datos"
         End If
-        ArchPant = "C:\ZZ\DispIdent01.dat"
+        ArchPant = CarpetaZZ & "\DispIdent01.dat"
 
         ' Each record is 107 bytes. This length must stay the same in every method that opens the
         ' register.
@@ -215,7 +217,7 @@ Partial Public Class Form1
         Dim NroRegWork As Integer
         Dim ArchPant As String
 
-        ArchPant = "C:\ZZ\DispIdent01.dat"
+        ArchPant = CarpetaZZ & "\DispIdent01.dat"
 
         NroRegWork = 107
         mC1 = FreeFile()
@@ -265,7 +267,7 @@ Partial Public Class Form1
         Dim mP1 As String
         Dim mC1 As Integer
         Dim wIntentosPUT As Integer
-        ArchPant = "C:\ZZ\DispIdent01.dat"
+        ArchPant = CarpetaZZ & "\DispIdent01.dat"
 
         mArchivoExiste = File.Exists(ArchPant)
         If mArchivoExiste = True Then
@@ -415,7 +417,7 @@ Partial Public Class Form1
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim mTitulo As String
         Dim mArchExiste As Boolean
-        mTitulo = "C:\ZZ\DispIdent01.dat"
+        mTitulo = CarpetaZZ & "\DispIdent01.dat"
 
         mArchExiste = File.Exists(mTitulo)
         ' The grid is cleared only when the file existed. Otherwise it keeps its rows.
@@ -455,11 +457,11 @@ Partial Public Class Form1
         Dim CarpetaMADRE As String = ""
 
         CarpetaMADRE = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
-        CarpetaMADRE = "C:\ZZ"
+        CarpetaMADRE = CarpetaZZ
         mNomArch = CarpetaMADRE & "\EoConfigBluetooth.dat"
 
         If Not Directory.Exists(CarpetaMADRE) Then
-            Directory.CreateDirectory("c:\zz")
+            Directory.CreateDirectory(CarpetaZZ)
         End If
 
         ' Any existing configuration file is overwritten.
@@ -491,6 +493,6 @@ Partial Public Class Form1
         Ref2.WriteLine(NomArchExt)
         Ref2.Close()
         Application.DoEvents()
-        MsgBox("Estructura creada en la carpeta local C:\ZZ", MsgBoxStyle.Information, Me.AcceptButton)
+        MsgBox("Estructura creada en la carpeta local " & CarpetaZZ, MsgBoxStyle.Information, Me.AcceptButton)
     End Sub
 End Class

@@ -1,5 +1,25 @@
 Imports System.Globalization
 Module Module1
+    ' The data folder: C:\ZZ unless the environment variable CARPETA_ZZ names another one.
+    Public CarpetaZZ As String = IIf(Environ("CARPETA_ZZ") = "", "C:\ZZ", Environ("CARPETA_ZZ"))
+
+    ' One record of DispIdent01.dat: 107 bytes, read and written with FileGet/FilePut.
+    Public Structure RegistroArchivoBluetooth
+        <VBFixedString(4)> Public Re_CReg As String
+        <VBFixedString(19)> Public Re_NDevice As String
+        <VBFixedString(11)> Public Re_NMovil As String
+        <VBFixedString(30)> Public Re_RazonSocial As String
+        <VBFixedString(10)> Public Re_Fecha As String
+        <VBFixedString(8)> Public Re_Hora As String
+        <VBFixedString(4)> Public Re_Rechazados As String
+        <VBFixedString(4)> Public Re_TDiario As String
+        <VBFixedString(4)> Public Re_TSemanal As String
+        <VBFixedString(4)> Public Re_TMensual As String
+        <VBFixedString(4)> Public Re_TAnual As String
+        <VBFixedString(3)> Public Re_Situacion As String
+        <VBFixedString(2)> Public Re_Baja As String
+    End Structure
+
     Public ClaveABuscar As String
     Public DatoFecha(50) As String
     Public FechaHoraInial As DateTime = DateTime.Now
