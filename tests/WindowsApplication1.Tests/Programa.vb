@@ -66,6 +66,7 @@ Public Module Programa
         If Preparar IsNot Nothing Then
             Directory.CreateDirectory(Datos)
             File.WriteAllLines(Path.Combine(Datos, "EoConfigBluetooth.dat"), {"7", "2", "0", "1", "3", "10", "7", "1", "1", "Remitente", "Hola..."})
+            File.WriteAllText(Path.Combine(Datos, "Texto-Config.TXT"), "Hola...")
             Preparar()
         End If
         CerrandoMensajes(Sub() Principal.Show())

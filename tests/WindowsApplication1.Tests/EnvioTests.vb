@@ -1,0 +1,47 @@
+''' <summary>Jobs 10 to 17: sending to the phones of the neighbourhood, its rules, counters and stop.</summary>
+Public Class EnvioTests
+    Private Const Acepta As String = "(00:1A:7D:DA:71:13);Nokia 6300;5898756;-60;ACCEPT"
+    Private Const Rechaza As String = "(00:1B:22:33:44:55);Galaxy S;5898764;-70;REJECT"
+    Private Const ConPin As String = "(00:1C:AA:BB:CC:DD);Xperia;5374476;-55;ACCEPT;PIN=1234"
+
+    ''' <summary>Sends all day long with the PIN 1234, clicks btStart and waits for the first round to end.</summary>
+    Private Shared Sub EnviarUnaRonda(ByVal Telefonos As String, Optional ByVal Ajustar As Action = Nothing)
+        Arrancar(Telefonos, Sub() Return)
+        Ctl(Of TextBox)("TextBox5").Text = "0"
+        Ctl(Of TextBox)("TextBox6").Text = "23"
+        Ctl(Of TextBox)("edPIN").Text = "1234"
+        If Ajustar IsNot Nothing Then Ajustar()
+        Pulsar("btStart")
+        Assert.True(Esperar(Function() Lista("lbLog").Contains("Comienzo de salto .....")))
+    End Sub
+
+    <Fact>
+    Public Sub UnaRondaEnviaLaCampañaYCuentaElResultado()
+        Dim Folleto As String = Path.Combine(Carpeta, "folleto.txt")
+        EnUi(Sub()
+                 EnviarUnaRonda(Acepta & vbLf & Rechaza & vbLf & ConPin,
+                                Sub()
+                                    File.WriteAllText(Folleto, "oferta")
+                                    Ctl(Of TextBox)("Remite").Text = "  Tienda  "
+                                    Ctl(Of ListBox)("lbFiles").Items.Add(Folleto)
+                                End Sub)
+                 Dim Log As String() = Lista("lbLog")
+                 Assert.Contains("Deteccion completada ...", Log)
+                 Assert.Contains("Comenzando a enviar archivo .:: (00:1A:7D:DA:71:13) :: " & Folleto, Log)
+                 Assert.Contains("Envio completado :: (00:1B:22:33:44:55) :: 46", Log)
+                 Assert.Equal(3, Principal.NDetectados)
+                 Assert.Equal(2, Principal.NAceptados)
+                 Assert.Equal(1, Principal.NRechazados)
+                 Dim Agenda As DataGridView = Principal.DataGridView1
+                 Assert.Equal("(00:1A:7D:DA:71:13)", Agenda.Rows(0).Cells(1).Value)
+                 Assert.Equal("Nokia 6300 (T.Movil)", Agenda.Rows(0).Cells(3).Value)
+                 Assert.Equal(1, Agenda.Rows(0).Cells(7).Value)
+                 Assert.Equal(1, Agenda.Rows(1).Cells(6).Value)
+             End Sub)
+        Dim Recibido As String = Path.Combine(Buzon, "00-1C-AA-BB-CC-DD", "Texto-Config.TXT")
+        Assert.Equal("oferta", File.ReadAllText(Path.Combine(Buzon, "00-1A-7D-DA-71-13", "folleto.txt")))
+        Assert.True(File.Exists(Recibido))
+        Assert.False(Directory.Exists(Path.Combine(Buzon, "00-1B-22-33-44-55")))
+        Assert.Contains(":: Tienda", File.ReadAllText(Path.Combine(Buzon, "received.log")))
+    End Sub
+End Class
