@@ -5,8 +5,8 @@ Partial Public Class Form1
 
     Public NroDeEnviosHoy As Integer
     ''' <summary>
-    ''' AgregarAIdentificados writes its new row at NFila - 1 after incrementing, so NFila must
-    ''' equal the row count before the add.
+    ''' AgregarAIdentificados sets NFila to one past the row that Rows.Add made and writes that row
+    ''' at NFila - 1.
     ''' </summary>
     Public NFila As Integer
     Public NCol As Integer
@@ -131,9 +131,8 @@ Partial Public Class Form1
         mNumSemanaDelAno = 0 'Para revisar en el final
         wRechazados = 0   'Para revisar en el final
 
-        DataGridView1.Rows.Add()
-        ' With 5 rows and NFila = 5, the new row is index 5 and NFila becomes 6.
-        NFila = NFila + 1 : SwExisteTelefono = NFila
+        ' Rows.Add gives the new row's index: with 5 rows it is 5, and NFila becomes 6.
+        NFila = DataGridView1.Rows.Add() + 1 : SwExisteTelefono = NFila
         DataGridView1.Rows(NFila - 1).Cells(0).Value = NFila - 1
         ' A freshly added row is empty, so these defaults are always applied here.
         If Trim(DataGridView1.Rows(NFila - 1).Cells(1).Value) = "" Then

@@ -1,12 +1,17 @@
 ''' <summary>Jobs 10 to 17: sending to the phones of the neighbourhood, its rules, counters and stop.</summary>
 Public Class EnvioTests
-    Private Const Acepta As String = "(00:1A:7D:DA:71:13);Nokia 6300;5898756;-60;ACCEPT"
-    Private Const Rechaza As String = "(00:1B:22:33:44:55);Galaxy S;5898764;-70;REJECT"
-    Private Const ConPin As String = "(00:1C:AA:BB:CC:DD);Xperia;5374476;-55;ACCEPT;PIN=1234"
+    Friend Const Acepta As String = "(00:1A:7D:DA:71:13);Nokia 6300;5898756;-60;ACCEPT"
+    Friend Const Rechaza As String = "(00:1B:22:33:44:55);Galaxy S;5898764;-70;REJECT"
+    Friend Const ConPin As String = "(00:1C:AA:BB:CC:DD);Xperia;5374476;-55;ACCEPT;PIN=1234"
 
-    ''' <summary>Sends all day long with the PIN 1234, clicks btStart and waits for the first round to end.</summary>
-    Private Shared Sub EnviarUnaRonda(ByVal Telefonos As String, Optional ByVal Ajustar As Action = Nothing)
+    ''' <summary>Starts on a prepared data folder and sends one round.</summary>
+    Friend Shared Sub EnviarUnaRonda(ByVal Telefonos As String, Optional ByVal Ajustar As Action = Nothing)
         Arrancar(Telefonos, Sub() Return)
+        Enviar(Ajustar)
+    End Sub
+
+    ''' <summary>Sends all day long with the PIN 1234 and waits for the first round to end.</summary>
+    Friend Shared Sub Enviar(Optional ByVal Ajustar As Action = Nothing)
         Ctl(Of TextBox)("TextBox5").Text = "0"
         Ctl(Of TextBox)("TextBox6").Text = "23"
         Ctl(Of TextBox)("edPIN").Text = "1234"

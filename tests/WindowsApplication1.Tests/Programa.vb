@@ -56,10 +56,7 @@ Public Module Programa
     ''' lets Preparar fill the data folder (without it the start finds none) and shows a new Form1.
     ''' </summary>
     Public Sub Arrancar(Optional ByVal Telefonos As String = "", Optional ByVal Preparar As Action = Nothing)
-        If WindowsApplication1.My.MyProject.Forms.m_Form1 IsNot Nothing Then
-            Principal.Close()
-            WindowsApplication1.My.MyProject.Forms.Form1 = Nothing
-        End If
+        Cerrar()
         If Directory.Exists(Carpeta) Then Directory.Delete(Carpeta, True)
         Directory.CreateDirectory(Carpeta)
         File.WriteAllText(Vecinos, Telefonos)
@@ -71,6 +68,30 @@ Public Module Programa
         End If
         CerrandoMensajes(Sub() Principal.Show())
     End Sub
+
+    ''' <summary>Closes Form1, as its user would, and starts it again on the same data folder.</summary>
+    Public Sub Reabrir(Optional ByVal Telefonos As String = Nothing)
+        Cerrar()
+        If Telefonos IsNot Nothing Then File.WriteAllText(Vecinos, Telefonos)
+        Principal.Show()
+    End Sub
+
+    Private Sub Cerrar()
+        If WindowsApplication1.My.MyProject.Forms.m_Form1 IsNot Nothing Then
+            Principal.Close()
+            WindowsApplication1.My.MyProject.Forms.Form1 = Nothing
+        End If
+    End Sub
+
+    ''' <summary>The sender or the authenticator that Form1 keeps to itself.</summary>
+    Public Function Interno(ByVal Nombre As String) As Object
+        Return GetType(Form1).GetProperty(Nombre, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(Principal)
+    End Function
+
+    ''' <summary>Column Columna of every device row of the agenda grid.</summary>
+    Public Function Agenda(Optional ByVal Columna As Integer = 1) As Object()
+        Return Principal.DataGridView1.Rows.Cast(Of DataGridViewRow).Where(Function(Fila) Not Fila.IsNewRow).Select(Function(Fila) Fila.Cells(Columna).Value).ToArray()
+    End Function
 
     ''' <summary>Runs Paso and closes every message box that it shows; gives how many there were.</summary>
     Public Function CerrandoMensajes(ByVal Paso As Action) As Integer
