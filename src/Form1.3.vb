@@ -425,7 +425,7 @@ Partial Public Class Form1
             DataGridView1.Rows.Clear()
         End If
     End Sub
-    Private Sub lbLog_SelectedIndexChanged(sender As Object, e As EventArgs)
+    Private Sub lbLog_SelectedIndexChanged(sender As Object, e As EventArgs) Handles lbLog.SelectedIndexChanged
         Dim NPos As Integer
         Dim NNombreDispositivo As String
         ' InStr is 1-based and returns 0 when there is no "(".
