@@ -177,6 +177,7 @@ Partial Public Class Form1
 
         Dim WorKArchivoDispBluetooth As RegistroArchivoBluetooth
         FileOpen(mC1, ArchPant, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, NroRegWork)
+        Array.Clear(DatoRegistro, 0, 11)
         Dim mCont As Integer
         mCont = 0
         Do While Not EOF(mC1)
@@ -186,8 +187,8 @@ Partial Public Class Form1
             FileGet(mC1, WorKArchivoDispBluetooth, mCont2)
 
             ' Only active records (Re_Baja = "NO") are considered. The first match fills
-            ' DatoRegistro and closes the file before returning. With no match, DatoRegistro keeps
-            ' its earlier contents.
+            ' DatoRegistro and closes the file before returning. With no match, DatoRegistro stays
+            ' empty, so a device is never judged by the record of the one before it.
             If WorKArchivoDispBluetooth.Re_Baja = "NO" And ClaveABuscar = Trim(UCase(WorKArchivoDispBluetooth.Re_NDevice)) Then
                 DatoRegistro(0) = WorKArchivoDispBluetooth.Re_CReg
                 DatoRegistro(1) = Trim(WorKArchivoDispBluetooth.Re_NDevice)
