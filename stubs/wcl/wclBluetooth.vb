@@ -30,7 +30,7 @@ Public Class wclAPI
 End Class
 
 Public Class wclBluetoothRadio
-    Public Name As String = "Local radio"
+    Friend Name As String = "Local radio"
     ' The authenticator that is open on this radio, if any.
     Friend Authenticator As wclAuthenticator
 

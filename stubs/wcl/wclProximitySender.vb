@@ -42,8 +42,8 @@ Public Class wclSendCompleteEventArgs
 End Class
 
 Public Class wclProximitySender
-    Public Const ERROR_REJECTED As Integer = 46
-    Public Const ERROR_FAILED As Integer = 43
+    Private Const ERROR_REJECTED As Integer = 46
+    Private Const ERROR_FAILED As Integer = 43
     Private Const SendDelayMs As Integer = 200
     Private Const SleepMs As Integer = 3000
 
