@@ -36,7 +36,6 @@ Public Class wclBluetoothRadio
 
     Public Sub Assign(ByVal Source As wclBluetoothRadio)
         Name = Source.Name
-        Authenticator = Source.Authenticator
     End Sub
 
     Public Function SetName(ByVal NewName As String) As Integer
