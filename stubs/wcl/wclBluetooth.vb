@@ -98,14 +98,12 @@ Public Class wclBluetoothDevices
 End Class
 
 Public Class wclPINRequestEventArgs
-    Inherits EventArgs
-    Public Device As wclBluetoothDevice
+    Inherits wclDeviceEventArgs
     Public PIN As String = ""
 End Class
 
 Public Class wclNumericComparisonEventArgs
-    Inherits EventArgs
-    Public Device As wclBluetoothDevice
+    Inherits wclDeviceEventArgs
 End Class
 
 Public Class wclPasskeyEventArgs
