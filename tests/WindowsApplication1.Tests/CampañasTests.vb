@@ -31,6 +31,21 @@ Public Class CampañasTests
     End Sub
 
     <Fact>
+    Public Sub CadaCampañaGuardadaSeListaUnaVez()
+        EnUi(Sub()
+                 Arrancar()
+                 For Each Nombre As String In {"Invierno", "Verano"}
+                     Ctl(Of TextBox)("TextBox2").Text = Nombre
+                     Ctl(Of TextBox)("TexCampa").Text = "Texto"
+                     Ctl(Of ListBox)("lbFiles").Items.AddRange({"a.jpg", "b.jpg"})
+                     Ctl(Of ListBox)("lbDevices").Items.Add("(00:11:22:33:44:55)")
+                     Pulsar("Button4")
+                 Next
+                 Assert.Equal({"INVIERNO", "VERANO"}, Lista("ListBox1").OrderBy(Function(Nombre) Nombre))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ArchivosYDispositivosSeQuitanUnoAUnoOTodos()
         EnUi(Sub()
                  Arrancar()
