@@ -44,7 +44,6 @@ End Class
 Public Class wclProximitySender
     Private Const ERROR_REJECTED As Integer = 46
     Private Const ERROR_FAILED As Integer = 43
-    Private Const SendDelayMs As Integer = 200
     Private Const SleepMs As Integer = 3000
 
     Public SendRadio As wclBluetoothRadio
@@ -132,7 +131,6 @@ Public Class wclProximitySender
 
     Private Sub Push(ByVal Phone As wclBluetoothDevice)
         RaiseEvent OnStartDelay(Me, EventArgs.Empty)
-        Threading.Thread.Sleep(SendDelayMs)
         RaiseEvent OnStopDelay(Me, EventArgs.Empty)
         RaiseEvent OnSendStarted(Me, New wclSendStartedEventArgs With {.Device = Phone})
         Dim Result As Integer = wclErrors.WCL_E_SUCCESS
