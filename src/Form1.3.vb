@@ -231,24 +231,26 @@ Partial Public Class Form1
         ' The grid is replaced entirely by the file contents.
         DataGridView1.Rows.Clear()
         Dim mCont As Integer
+        Dim mFila As Integer
         mCont = 0
         Do While Not EOF(mC1)
             Dim mCont2 As Integer
             mCont2 = mCont + 1
             FileGet(mC1, WorKArchivoDispBluetooth, mCont2)
             If WorKArchivoDispBluetooth.Re_Baja = "NO" Then
-                DataGridView1.Rows.Add()
-                DataGridView1.Rows(mCont).Cells(0).Value = Trim(WorKArchivoDispBluetooth.Re_CReg)
-                DataGridView1.Rows(mCont).Cells(1).Value = Trim(WorKArchivoDispBluetooth.Re_NDevice)
-                DataGridView1.Rows(mCont).Cells(2).Value = Trim(WorKArchivoDispBluetooth.Re_NMovil)
-                DataGridView1.Rows(mCont).Cells(3).Value = Trim(WorKArchivoDispBluetooth.Re_RazonSocial)
-                DataGridView1.Rows(mCont).Cells(4).Value = Trim(WorKArchivoDispBluetooth.Re_Fecha)
-                DataGridView1.Rows(mCont).Cells(5).Value = Trim(WorKArchivoDispBluetooth.Re_Hora)
-                DataGridView1.Rows(mCont).Cells(6).Value = Trim(WorKArchivoDispBluetooth.Re_Rechazados)
-                DataGridView1.Rows(mCont).Cells(7).Value = Trim(WorKArchivoDispBluetooth.Re_TDiario)
-                DataGridView1.Rows(mCont).Cells(8).Value = Trim(WorKArchivoDispBluetooth.Re_TSemanal)
-                DataGridView1.Rows(mCont).Cells(9).Value = Trim(WorKArchivoDispBluetooth.Re_TMensual)
-                DataGridView1.Rows(mCont).Cells(10).Value = Trim(WorKArchivoDispBluetooth.Re_TAnual)
+                ' Only active records get a row, so the row is the one that Rows.Add gives.
+                mFila = DataGridView1.Rows.Add()
+                DataGridView1.Rows(mFila).Cells(0).Value = Trim(WorKArchivoDispBluetooth.Re_CReg)
+                DataGridView1.Rows(mFila).Cells(1).Value = Trim(WorKArchivoDispBluetooth.Re_NDevice)
+                DataGridView1.Rows(mFila).Cells(2).Value = Trim(WorKArchivoDispBluetooth.Re_NMovil)
+                DataGridView1.Rows(mFila).Cells(3).Value = Trim(WorKArchivoDispBluetooth.Re_RazonSocial)
+                DataGridView1.Rows(mFila).Cells(4).Value = Trim(WorKArchivoDispBluetooth.Re_Fecha)
+                DataGridView1.Rows(mFila).Cells(5).Value = Trim(WorKArchivoDispBluetooth.Re_Hora)
+                DataGridView1.Rows(mFila).Cells(6).Value = Trim(WorKArchivoDispBluetooth.Re_Rechazados)
+                DataGridView1.Rows(mFila).Cells(7).Value = Trim(WorKArchivoDispBluetooth.Re_TDiario)
+                DataGridView1.Rows(mFila).Cells(8).Value = Trim(WorKArchivoDispBluetooth.Re_TSemanal)
+                DataGridView1.Rows(mFila).Cells(9).Value = Trim(WorKArchivoDispBluetooth.Re_TMensual)
+                DataGridView1.Rows(mFila).Cells(10).Value = Trim(WorKArchivoDispBluetooth.Re_TAnual)
             End If
 
             Application.DoEvents()

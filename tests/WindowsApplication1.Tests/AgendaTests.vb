@@ -25,6 +25,17 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub UnaFilaSinTelefonoNoSeGrabaNiDesplazaALasDemas()
+        EnUi(Sub()
+                 EnvioTests.EnviarUnaRonda(EnvioTests.Acepta & vbLf & EnvioTests.Rechaza)
+                 Principal.DataGridView1.Rows(0).Cells(2).Value = ""
+                 Pulsar("Button5")
+                 Reabrir()
+                 Assert.Equal({"(00:1B:22:33:44:55)"}, Agenda())
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Button1BorraElArchivoYVaciaLaAgenda()
         EnUi(Sub()
                  EnvioTests.EnviarUnaRonda(EnvioTests.Acepta)
