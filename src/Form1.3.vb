@@ -260,7 +260,7 @@ Partial Public Class Form1
         FileClose(mC1)
     End Sub
     Public Sub GrabarAgenda()
-        ' Every error in this method is skipped silently, including a failed open or write.
+        ' Errors are skipped, but a failed open or write is reported once the file is closed.
         On Error Resume Next
         Dim NroRegWork As Integer
         Dim ArchPant As String
@@ -269,6 +269,7 @@ Partial Public Class Form1
         Dim mP1 As String
         Dim mC1 As Integer
         Dim wIntentosPUT As Integer
+        Dim mTimerActivo As Boolean
         ArchPant = CarpetaZZ & "\DispIdent01.dat"
 
         mArchivoExiste = File.Exists(ArchPant)
@@ -329,6 +330,13 @@ Partial Public Class Form1
         Next mCont2
         Application.DoEvents()
         FileClose(mC1)
+        If Err.Number <> 0 Then
+            ' The timer waits while the message shows, so its periodic save does not repeat it.
+            mTimerActivo = Timer1.Enabled
+            Timer1.Stop()
+            MsgBox("No se ha podido grabar la agenda " & ArchPant, MsgBoxStyle.Critical, "Agenda")
+            Timer1.Enabled = mTimerActivo
+        End If
         ' This needs at least two rows. With fewer, the resulting error is skipped by On Error
         ' Resume Next.
         DataGridView1.CurrentCell = DataGridView1.Rows(1).Cells(1)

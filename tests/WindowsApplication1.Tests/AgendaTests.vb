@@ -36,6 +36,16 @@ Public Class AgendaTests
     End Sub
 
     <Fact>
+    Public Sub UnaAgendaQueNoSePuedeGrabarLoAvisa()
+        EnUi(Sub()
+                 Arrancar()
+                 File.Delete(Path.Combine(Datos, "DispIdent01.dat"))
+                 Directory.CreateDirectory(Path.Combine(Datos, "DispIdent01.dat"))
+                 Assert.Equal(1, CerrandoMensajes(Sub() Pulsar("Button5")))
+             End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Button1BorraElArchivoYVaciaLaAgenda()
         EnUi(Sub()
                  EnvioTests.EnviarUnaRonda(EnvioTests.Acepta)
