@@ -371,7 +371,7 @@ Partial Public Class Form1
         TextBox17.Text = DatoFecha(10)
         TextBox20.Text = DatoFecha(11)
         TextBox21.Text = DatoFecha(12)
-        TextBox22.Text = DatoFecha(20)
+        TextBox22.Text = DatoFecha(13)
         TextBox23.Text = DatoFecha(14)
         TextBox24.Text = DatoFecha(15)
         TextBox25.Text = DatoFecha(16)

@@ -9,6 +9,7 @@ Public Class ArranqueTests
                  Assert.Equal("Hola...", File.ReadAllText(Path.Combine(Datos, "Texto-Config.TXT")).Trim())
                  Assert.Equal("Remitente", Ctl(Of TextBox)("Remite").Text)
                  Assert.Equal(WindowsApplication1.My.MyProject.Application.Info.Version.ToString(), Ctl(Of TextBox)("TextBox19").Text)
+                 Assert.Equal(DatoFecha(13), Ctl(Of TextBox)("TextBox22").Text)
                  Assert.Contains("BLUETOOTH", Principal.Text)
              End Sub)
     End Sub
