@@ -92,9 +92,9 @@ Partial Public Class Form1
             If Trim(NombreDispositivo) <> "" Then
                 DataGridView1.Rows(SwExisteTelefono).Cells(3).Value = NombreDispositivo + " (" + Trim(Label54.Text) + ")"
             End If
-            ' The date is converted with the current culture and its first 10 characters are kept,
-            ' e.g. "21/11/2016 18:05:09" gives "21/11/2016".
-            DataGridView1.Rows(SwExisteTelefono).Cells(4).Value = Mid(mFecha, 1, 10)
+            ' The date alone, in the current culture's short form, e.g. "21/11/2016"; the record
+            ' keeps 10 characters.
+            DataGridView1.Rows(SwExisteTelefono).Cells(4).Value = Mid(mFecha.ToShortDateString, 1, 10)
             DataGridView1.Rows(SwExisteTelefono).Cells(5).Value = mFecha2
             DataGridView1.Rows(SwExisteTelefono).Cells(6).Value = NRechazadosHoyPorElMismoTelefono
             DataGridView1.Rows(SwExisteTelefono).Cells(7).Value = NroDeEnviosHoy
@@ -144,7 +144,7 @@ Partial Public Class Form1
         If Trim(NombreDispositivo) <> "" Then
             DataGridView1.Rows(NFila - 1).Cells(3).Value = NombreDispositivo + " (" + Trim(Label54.Text) + ")"
         End If
-        DataGridView1.Rows(NFila - 1).Cells(4).Value = Mid(mFecha, 1, 10)
+        DataGridView1.Rows(NFila - 1).Cells(4).Value = Mid(mFecha.ToShortDateString, 1, 10)
         DataGridView1.Rows(NFila - 1).Cells(5).Value = mFecha2
         DataGridView1.Rows(NFila - 1).Cells(6).Value = NRechazadosHoyPorElMismoTelefono
         DataGridView1.Rows(NFila - 1).Cells(7).Value = NroDeEnviosHoy  'Primero fue cero antes de hacer el proceso con los mesajes 27.08.2016

@@ -75,8 +75,8 @@ Module Module1
         DatoFecha(23) = hasta
         DatoFecha(24) = iML - iw
         DatoFecha(25) = "*"
-        ' Hour 0 matches no range, so slot 25 keeps "*" then; Hour never reaches 24.
-        If DateTime.Now.Hour >= 1 And DateTime.Now.Hour < 7 Then DatoFecha(25) = "Madrugada"
+        ' Hours 0 to 6 are Madrugada; Hour never reaches 24.
+        If DateTime.Now.Hour >= 0 And DateTime.Now.Hour < 7 Then DatoFecha(25) = "Madrugada"
         If DateTime.Now.Hour >= 7 And DateTime.Now.Hour < 14 Then DatoFecha(25) = "Mañana"
         If DateTime.Now.Hour >= 14 And DateTime.Now.Hour < 20 Then DatoFecha(25) = "Tarde"
         If DateTime.Now.Hour >= 20 And DateTime.Now.Hour <= 24 Then DatoFecha(25) = "Noche"
