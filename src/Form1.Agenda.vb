@@ -449,7 +449,7 @@ Partial Public Class Form1
         End If
         TextBox8.Text = NNombreDispositivo
     End Sub
-    Private Sub Button8_Click_1(sender As Object, e As EventArgs) Handles Button8.Click
+    Private Sub Button8_Click(sender As Object, e As EventArgs) Handles Button8.Click
         '10.12.2016
         Me.Hide()
         My.Forms.Form2.Show()
