@@ -33,10 +33,10 @@ Partial Public Class Form1
     Public Sub ActualizarAgenda()
         Dim mFecha As Date
         Dim mFecha2 As String
-        Dim wRechazados As Integer
-        Dim wNroDeEnvios As Integer
+        Dim wEnviosAnuales As Integer
+        Dim wEnviosSemanales As Integer
         Dim SwExisteTelefono As Integer
-        Dim mNumSemanaDelAno As Integer
+        Dim wEnviosMensuales As Integer
 
         mFecha = Date.Now
         mFecha2 = TimeString
@@ -64,18 +64,18 @@ Partial Public Class Form1
                 ' at 1.
                 NRechazadosHoyPorElMismoTelefono = Val(DataGridView1.Rows(SwExisteTelefono).Cells(6).Value)
                 NroDeEnviosHoy = Val(DataGridView1.Rows(SwExisteTelefono).Cells(7).Value) + 1
-                wNroDeEnvios = Val(DataGridView1.Rows(SwExisteTelefono).Cells(8).Value) + 1
-                mNumSemanaDelAno = Val(DataGridView1.Rows(SwExisteTelefono).Cells(9).Value) + 1
-                wRechazados = Val(DataGridView1.Rows(SwExisteTelefono).Cells(10).Value) + 1
+                wEnviosSemanales = Val(DataGridView1.Rows(SwExisteTelefono).Cells(8).Value) + 1
+                wEnviosMensuales = Val(DataGridView1.Rows(SwExisteTelefono).Cells(9).Value) + 1
+                wEnviosAnuales = Val(DataGridView1.Rows(SwExisteTelefono).Cells(10).Value) + 1
             End If
 
             If SwRechazadoAceptado = 2 Or SwRechazadoAceptado = 3 Then
                 ' A refusal adds 1 only to the refused count and leaves the totals unchanged.
                 NRechazadosHoyPorElMismoTelefono = Val(DataGridView1.Rows(SwExisteTelefono).Cells(6).Value) + 1
                 NroDeEnviosHoy = Val(DataGridView1.Rows(SwExisteTelefono).Cells(7).Value)
-                wNroDeEnvios = Val(DataGridView1.Rows(SwExisteTelefono).Cells(8).Value)
-                mNumSemanaDelAno = Val(DataGridView1.Rows(SwExisteTelefono).Cells(9).Value)
-                wRechazados = Val(DataGridView1.Rows(SwExisteTelefono).Cells(10).Value)
+                wEnviosSemanales = Val(DataGridView1.Rows(SwExisteTelefono).Cells(8).Value)
+                wEnviosMensuales = Val(DataGridView1.Rows(SwExisteTelefono).Cells(9).Value)
+                wEnviosAnuales = Val(DataGridView1.Rows(SwExisteTelefono).Cells(10).Value)
             End If
 
 
@@ -98,9 +98,9 @@ Partial Public Class Form1
             DataGridView1.Rows(SwExisteTelefono).Cells(5).Value = mFecha2
             DataGridView1.Rows(SwExisteTelefono).Cells(6).Value = NRechazadosHoyPorElMismoTelefono
             DataGridView1.Rows(SwExisteTelefono).Cells(7).Value = NroDeEnviosHoy
-            DataGridView1.Rows(SwExisteTelefono).Cells(8).Value = wNroDeEnvios
-            DataGridView1.Rows(SwExisteTelefono).Cells(9).Value = mNumSemanaDelAno
-            DataGridView1.Rows(SwExisteTelefono).Cells(10).Value = wRechazados
+            DataGridView1.Rows(SwExisteTelefono).Cells(8).Value = wEnviosSemanales
+            DataGridView1.Rows(SwExisteTelefono).Cells(9).Value = wEnviosMensuales
+            DataGridView1.Rows(SwExisteTelefono).Cells(10).Value = wEnviosAnuales
         End If
     End Sub
     Public Sub AgregarAIdentificados()
@@ -108,9 +108,9 @@ Partial Public Class Form1
         Dim mFecha As Date
         Dim mFecha2 As String
         Dim SwExisteTelefono As Integer
-        Dim mNumSemanaDelAno As Integer
-        Dim wNroDeEnvios As Integer
-        Dim wRechazados As Integer
+        Dim wEnviosMensuales As Integer
+        Dim wEnviosSemanales As Integer
+        Dim wEnviosAnuales As Integer
         mFecha = Date.Now
         mFecha2 = TimeString
         SwExisteTelefono = 999999999
@@ -127,9 +127,9 @@ Partial Public Class Form1
 
         NRechazadosHoyPorElMismoTelefono = 0    'Es cero porque se adiciona ahora alguien desconocido
         NroDeEnviosHoy = 0      'Es cero porque se adiciona aquí porque no soló va a rechazar sino aceptar
-        wNroDeEnvios = 0     'Para revisar en el final
-        mNumSemanaDelAno = 0 'Para revisar en el final
-        wRechazados = 0   'Para revisar en el final
+        wEnviosSemanales = 0     'Para revisar en el final
+        wEnviosMensuales = 0 'Para revisar en el final
+        wEnviosAnuales = 0   'Para revisar en el final
 
         ' Rows.Add gives the new row's index: with 5 rows it is 5, and NFila becomes 6.
         NFila = DataGridView1.Rows.Add() + 1 : SwExisteTelefono = NFila
@@ -148,9 +148,9 @@ Partial Public Class Form1
         DataGridView1.Rows(NFila - 1).Cells(5).Value = mFecha2
         DataGridView1.Rows(NFila - 1).Cells(6).Value = NRechazadosHoyPorElMismoTelefono
         DataGridView1.Rows(NFila - 1).Cells(7).Value = NroDeEnviosHoy  'Primero fue cero antes de hacer el proceso con los mesajes 27.08.2016
-        DataGridView1.Rows(NFila - 1).Cells(8).Value = wNroDeEnvios
-        DataGridView1.Rows(NFila - 1).Cells(9).Value = mNumSemanaDelAno
-        DataGridView1.Rows(NFila - 1).Cells(10).Value = wRechazados
+        DataGridView1.Rows(NFila - 1).Cells(8).Value = wEnviosSemanales
+        DataGridView1.Rows(NFila - 1).Cells(9).Value = wEnviosMensuales
+        DataGridView1.Rows(NFila - 1).Cells(10).Value = wEnviosAnuales
 
     End Sub
     Public Sub BuscarTelefonoYSacarValores()
