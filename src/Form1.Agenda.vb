@@ -464,13 +464,10 @@ Partial Public Class Form1
         Dim Aux(0 To 20) As String
         Dim a As Integer
         Dim mNomArch, mNomArchExpor As String
-        Dim CarpetaMADRE As String = ""
 
-        CarpetaMADRE = Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
-        CarpetaMADRE = CarpetaZZ
-        mNomArch = CarpetaMADRE & "\EoConfigBluetooth.dat"
+        mNomArch = CarpetaZZ & "\EoConfigBluetooth.dat"
 
-        If Not Directory.Exists(CarpetaMADRE) Then
+        If Not Directory.Exists(CarpetaZZ) Then
             Directory.CreateDirectory(CarpetaZZ)
         End If
 
@@ -497,7 +494,7 @@ Partial Public Class Form1
         Ref.Close()
 
         mNomArchExpor = "Texto-Config.TXT"
-        mNomArch = CarpetaMADRE & "\" & mNomArchExpor
+        mNomArch = CarpetaZZ & "\" & mNomArchExpor
         Ref2 = New System.IO.StreamWriter(mNomArch)
         NomArchExt = Trim(Aux(11))
         Ref2.WriteLine(NomArchExt)
