@@ -1,7 +1,6 @@
 Imports System.IO
 
 Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
 
     Public NroDeEnviosHoy As Integer
     ''' <summary>
@@ -107,13 +106,11 @@ Partial Public Class Form1
         'En este procedimiento queda un dispositivo identificado y se debe de almacenar en la agenda
         Dim mFecha As Date
         Dim mFecha2 As String
-        Dim SwExisteTelefono As Integer
         Dim wEnviosMensuales As Integer
         Dim wEnviosSemanales As Integer
         Dim wEnviosAnuales As Integer
         mFecha = Date.Now
         mFecha2 = TimeString
-        SwExisteTelefono = 999999999
 
         Dim mContador As Integer
         For mContador = 0 To DataGridView1.Rows.Count - 1
@@ -132,7 +129,7 @@ Partial Public Class Form1
         wEnviosAnuales = 0   'Para revisar en el final
 
         ' Rows.Add gives the new row's index: with 5 rows it is 5, and NFila becomes 6.
-        NFila = DataGridView1.Rows.Add() + 1 : SwExisteTelefono = NFila
+        NFila = DataGridView1.Rows.Add() + 1
         DataGridView1.Rows(NFila - 1).Cells(0).Value = NFila - 1
         ' A freshly added row is empty, so these defaults are always applied here.
         If Trim(DataGridView1.Rows(NFila - 1).Cells(1).Value) = "" Then
@@ -284,20 +281,16 @@ Partial Public Class Form1
         If mC1 <= 0 Then
             mC1 = 1
         End If
-        Dim mSerial As String
         Dim WorKArchivoDispBluetooth As RegistroArchivoBluetooth
-        Dim mEntero As Integer
         FileOpen(mC1, ArchPant, OpenMode.Random, OpenAccess.ReadWrite, OpenShare.Shared, NroRegWork)
         Dim mCont2 As Integer
         For mCont2 = 0 To DataGridView1.Rows.Count - 1
             Application.DoEvents()
-            mSerial = Trim(DataGridView1.Rows(mCont2).Cells(2).Value)
             ' Rows with an empty column 2 are not written, which leaves that record number unused
             ' in the file.
             If Trim(DataGridView1.Rows(mCont2).Cells(2).Value) <> "" Then
-                mEntero = mCont2
                 ' The row index is stored zero-padded, e.g. row 7 becomes "0007".
-                WorKArchivoDispBluetooth.Re_CReg = Format(mEntero, "0000")
+                WorKArchivoDispBluetooth.Re_CReg = Format(mCont2, "0000")
                 DataGridView1.CurrentCell = DataGridView1.Rows(mCont2).Cells(1)
                 WorKArchivoDispBluetooth.Re_NDevice = DataGridView1.CurrentCell.Value
                 DataGridView1.CurrentCell = DataGridView1.Rows(mCont2).Cells(2)

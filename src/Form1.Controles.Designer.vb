@@ -1,5 +1,4 @@
 Partial Class Form1
-    Inherits System.Windows.Forms.Form
 
     Private WithEvents OpenDialog As System.Windows.Forms.OpenFileDialog
 

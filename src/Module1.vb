@@ -30,8 +30,6 @@ Module Module1
         ' DayOfWeek counts Sunday as 0, so Wednesday (3) steps back 4 days to Saturday.
         Dim p0 As DateTime = p.AddDays(-p.DayOfWeek - 1) 'Gets Start Of The Week
         Dim p1 As DateTime = p.AddDays(-p.DayOfWeek - 1).AddDays(6) 'Gets End Of The Week
-        FechaHoraInial = FechaHoraInial
-        FechaHoraFinal = FechaHoraFinal
         Dim cultura As CultureInfo = CultureInfo.CurrentCulture
         Dim calendario As Calendar = cultura.Calendar
         Dim weekNumber As Integer = calendario.GetWeekOfYear(DateTime.Today, CalendarWeekRule.FirstFourDayWeek, DayOfWeek.Monday)
