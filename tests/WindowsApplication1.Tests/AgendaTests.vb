@@ -1,4 +1,4 @@
-''' <summary>Job 18: the agenda of identified devices, kept in DispIdent01.dat.</summary>
+''' <summary>The agenda of identified devices, kept in DispIdent01.dat.</summary>
 Public Class AgendaTests
     Private Const Nuevo As String = "(00:1D:01:02:03:04);Moto;5898756;-80;ACCEPT"
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 1, 2, 19 and 20: start, configuration, information window and close.</summary>
+''' <summary>Start, configuration, information window and close.</summary>
 Public Class ArranqueTests
 
     <Fact>

@@ -1,4 +1,4 @@
-''' <summary>Jobs 3 to 7 and 9: campaigns, their files and devices to skip, and the SMS text.</summary>
+''' <summary>Campaigns, their files and devices to skip, and the SMS text.</summary>
 Public Class CampañasTests
 
     <Fact>

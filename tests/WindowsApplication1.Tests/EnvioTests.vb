@@ -1,4 +1,4 @@
-''' <summary>Jobs 10 to 17: sending to the phones of the neighbourhood, its rules, counters and stop.</summary>
+''' <summary>Sending to the phones of the neighbourhood, its rules, counters and stop.</summary>
 Public Class EnvioTests
     Friend Const Acepta As String = "(00:1A:7D:DA:71:13);Nokia 6300;5898756;-60;ACCEPT"
     Friend Const Rechaza As String = "(00:1B:22:33:44:55);Galaxy S;5898764;-70;REJECT"

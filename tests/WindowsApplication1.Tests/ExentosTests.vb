@@ -1,4 +1,4 @@
-''' <summary>Job 8: the exempt devices, kept in Bl-Exentos01.BT3.</summary>
+''' <summary>The exempt devices, kept in Bl-Exentos01.BT3.</summary>
 Public Class ExentosTests
 
     <Fact>
