@@ -93,6 +93,10 @@ Public Class EnvioTests
                  Assert.Equal(1, Principal.NNulosOErroneos)
                  Assert.Equal(1, Principal.NAceptados)
                  Assert.Equal({0, 0}, Agenda(6))
+                 EnviarUnaRonda("(00:1E:01:02:03:04);Lumia;5898764;-65;ACCEPT;PASSKEY=1234",
+                                Sub() Ctl(Of TextBox)("edPIN").Text = "")
+                 Assert.Contains("Envio completado :: (00:1E:01:02:03:04) :: 43", Lista("lbLog"))
+                 Assert.Equal(1, Principal.NNulosOErroneos)
              End Sub)
     End Sub
 
